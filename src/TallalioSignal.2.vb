@@ -121,7 +121,7 @@ Partial Public Class TallalioSignal
         Select Case ReMessage.Split("|")(0)
             Case "訊號版本"
                 '初始畫面要求 策略名稱|日期-時間!傳送帳號資訊&帳號資訊~
-                Me.BeginInvoke(New Action(Sub() GetVersRuest()))
+                Me.BeginInvoke(New Action(Sub() SetVersion(ReMessage)))
         End Select
     End Sub
 
@@ -206,7 +206,7 @@ Partial Public Class TallalioSignal
 
                 ' A valid signal file holds four comma fields: name, quantity, average price and
                 ' max quantity.
-                If txtfileString.Split(",").Count = 4 And txtfileString.Split(",")(0) <> "" And GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)) Then
+                If txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)) Then
                     Dim QtySig As Short = CShort(txtfileString.Split(",")(1))
                     Dim AvgPriceSig As Short = CShort(txtfileString.Split(",")(2))
                     Dim MaxQtySig As Short = CShort(txtfileString.Split(",")(3))
@@ -399,7 +399,7 @@ Partial Public Class TallalioSignal
                     txtfileString = If(GVswitch,
                                         GV_GetNamedString(.Rows(i).Cells(3).Value, ""),
                                         My.Computer.FileSystem.ReadAllText(ReadTxtPath & .Rows(i).Cells(3).Value & ".txt"))
-                    Select Case If(txtfileString.Split(",").Count = 4 And txtfileString.Split(",")(0) <> "" And GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)), 1, 0)
+                    Select Case If(txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)), 1, 0)
                         Case 0       'line length Error !!!
                             ' A malformed entry stops sending and resets the buttons, but the loop
                             ' still finishes and the totals are still applied.

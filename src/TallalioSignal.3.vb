@@ -4,8 +4,6 @@ Partial Public Class TallalioSignal
 
     '為 Windows Form 設計工具的必要項
 
-    Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" (ByVal lpExistingFileName As String, _
-                                                            ByVal lpNewFileName As String) As Long
     Public Function GetSignalRow(Name As String) As Int16
         ' Returns -1 when no row's cell 3 equals Name. Otherwise it returns the first match.
         GetSignalRow = -1

@@ -68,7 +68,7 @@ Partial Public Class TallalioSignal
         SetCreatLogTable()
 
         '建立伺服器連線
-        websocket = New WebSocket("ws://203.0.113.10:8080")
+        websocket = New WebSocket(My.Settings.ServerUrl)
         ' Handlers are attached before Open so that an early Opened, Error or Closed event is not
         ' lost.
         AddHandler websocket.MessageReceived, AddressOf Websocket_MessageReceived
@@ -124,6 +124,9 @@ Partial Public Class TallalioSignal
     ''' closes the remaining forms.
     ''' </summary>
     Private Sub TallalioSignal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's Application.Exit raises this again for the form that is already closing; that
+        ' nested call is skipped, as .NET skips a second Exit.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Try
             '存設定值
             SetINI()
