@@ -110,32 +110,28 @@ Partial Class Setup
         '
         'UserControlSetupConnect1
         '
-        Me.UserControlSetupConnect1.Location = New System.Drawing.Point(140, 32)
+        Me.UserControlSetupConnect1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserControlSetupConnect1.Name = "UserControlSetupConnect1"
-        Me.UserControlSetupConnect1.Size = New System.Drawing.Size(576, 275)
         Me.UserControlSetupConnect1.TabIndex = 2
         '
         'UserControlSetupSetup1
         '
-        Me.UserControlSetupSetup1.Location = New System.Drawing.Point(140, 32)
+        Me.UserControlSetupSetup1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserControlSetupSetup1.Name = "UserControlSetupSetup1"
-        Me.UserControlSetupSetup1.Size = New System.Drawing.Size(576, 275)
         Me.UserControlSetupSetup1.TabIndex = 3
         Me.UserControlSetupSetup1.Visible = False
         '
         'UserControlSetupUpdate1
         '
-        Me.UserControlSetupUpdate1.Location = New System.Drawing.Point(140, 32)
+        Me.UserControlSetupUpdate1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserControlSetupUpdate1.Name = "UserControlSetupUpdate1"
-        Me.UserControlSetupUpdate1.Size = New System.Drawing.Size(576, 275)
         Me.UserControlSetupUpdate1.TabIndex = 4
         Me.UserControlSetupUpdate1.Visible = False
         '
         'UserControlSetupNotice1
         '
-        Me.UserControlSetupNotice1.Location = New System.Drawing.Point(140, 32)
+        Me.UserControlSetupNotice1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserControlSetupNotice1.Name = "UserControlSetupNotice1"
-        Me.UserControlSetupNotice1.Size = New System.Drawing.Size(576, 275)
         Me.UserControlSetupNotice1.TabIndex = 5
         Me.UserControlSetupNotice1.Visible = False
         '

@@ -226,21 +226,18 @@ Namespace Guna.UI2.WinForms
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
-        Public Overrides Property Text As String
-            Get
-                Return MyBase.Text
-            End Get
-            Set(value As String)
-                MyBase.Text = value
-                If _validating OrElse value = "" Then Return
-                _validating = True
-                Try
-                    ValidateEditText()
-                Finally
-                    _validating = False
-                End Try
-            End Set
-        End Property
+        ' .NET takes typed or set text into Value when Value is read; Mono does not, so the text is
+        ' taken in as it changes. Empty text stays empty, as it does until .NET reads Value.
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If _validating OrElse Text = "" Then Return
+            _validating = True
+            Try
+                ValidateEditText()
+            Finally
+                _validating = False
+            End Try
+        End Sub
 
         Public Overrides Property BackColor As Color
             Get
@@ -346,6 +343,9 @@ Namespace Guna.UI2.WinForms
                 Dim source As Object = DataSource
                 DataSource = Nothing
                 DataSource = source
+                For Each c As DataGridViewColumn In Columns
+                    If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells Then AutoResizeColumn(c.Index, c.AutoSizeMode)
+                Next
             End If
         End Sub
     End Class
