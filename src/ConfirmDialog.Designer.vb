@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class CTWarning
+Partial Class ConfirmDialog
     Inherits System.Windows.Forms.Form
 
     'Form 覆寫 Dispose 以清除元件清單。
@@ -35,8 +35,7 @@ Partial Class CTWarning
         Me.Guna2HtmlLabel1.Name = "Guna2HtmlLabel1"
         Me.Guna2HtmlLabel1.Size = New System.Drawing.Size(352, 80)
         Me.Guna2HtmlLabel1.TabIndex = 0
-        Me.Guna2HtmlLabel1.Text = "確定開始傳送訊號?"
-        Me.Guna2HtmlLabel1.TextAlignment = System.Drawing.ContentAlignment.MiddleCenter
+                Me.Guna2HtmlLabel1.TextAlignment = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Btn_Confirm
         '
@@ -66,7 +65,7 @@ Partial Class CTWarning
         Me.Btn_Cancel.TabIndex = 2
         Me.Btn_Cancel.Text = "取消"
         '
-        'CTWarning
+        'ConfirmDialog
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -76,10 +75,10 @@ Partial Class CTWarning
         Me.Controls.Add(Me.Btn_Confirm)
         Me.Controls.Add(Me.Guna2HtmlLabel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "CTWarning"
+        Me.Name = "ConfirmDialog"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "CTWarning"
+        Me.Text = "ConfirmDialog"
         Me.ResumeLayout(False)
 
     End Sub
