@@ -281,8 +281,14 @@ Namespace Guna.UI2.WinForms
         Public Property UseTransparentBackground As Boolean
         Private _back As Color
 
+        ' Mono's drop-down calendar draws each day with LineLimit in a cell as high as Font.Height,
+        ' which libgdiplus finds a pixel short of a line, so no day showed; the limit is lifted.
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim calendar = GetType(DateTimePicker).GetField("month_calendar", flags)?.GetValue(Me)
+            Dim format = TryCast(calendar?.GetType().GetField("centered_format", flags)?.GetValue(calendar), StringFormat)
+            If format IsNot Nothing Then format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
         End Sub
 
         Public Overrides Property BackColor As Color
@@ -300,6 +306,16 @@ Namespace Guna.UI2.WinForms
             End Get
             Set(value As Color)
                 MyBase.BackColor = Color.FromArgb(255, value)
+            End Set
+        End Property
+
+        ' Mono draws the date on its own white background, so a ForeColor
+        ' meant for FillColor is not handed on: the base control's own readable colour stays.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
             End Set
         End Property
     End Class
