@@ -344,7 +344,8 @@ Namespace Guna.UI2.WinForms
         End Sub
 
         ' Mono's grid leaves the cells of rows added to a bound list, or of a list put in its place,
-        ' empty; binding the list again shows their values.
+        ' empty; binding the list again shows their values. Nor does it size AllCells columns to a
+        ' new data source, so they are sized on each one.
         Private bound As IBindingList
 
         Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
@@ -352,6 +353,9 @@ Namespace Guna.UI2.WinForms
             If bound IsNot Nothing Then RemoveHandler bound.ListChanged, AddressOf Bound_ListChanged
             bound = TryCast(DataSource, IBindingList)
             If bound IsNot Nothing Then AddHandler bound.ListChanged, AddressOf Bound_ListChanged
+            For Each c As DataGridViewColumn In Columns
+                If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells Then AutoResizeColumn(c.Index, c.AutoSizeMode)
+            Next
         End Sub
 
         Private Sub Bound_ListChanged(sender As Object, e As ListChangedEventArgs)
@@ -359,9 +363,6 @@ Namespace Guna.UI2.WinForms
                 Dim source As Object = DataSource
                 DataSource = Nothing
                 DataSource = source
-                For Each c As DataGridViewColumn In Columns
-                    If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells Then AutoResizeColumn(c.Index, c.AutoSizeMode)
-                Next
             End If
         End Sub
     End Class
