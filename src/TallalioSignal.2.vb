@@ -98,7 +98,7 @@ Partial Public Class TallalioSignal
         Me.BeginInvoke(New Action(Sub() SaveLogs("與Socket伺服器連線成功")))
         Me.BeginInvoke(New Action(Sub() Timer_Disconnect.Stop()))
         Me.BeginInvoke(New Action(Sub() GetSignalINI()))
-        If Btn_StartRun.Checked Then SetOpenRun()
+        Me.BeginInvoke(New Action(Sub() If Btn_StartRun.Checked Then SetOpenRun()))
     End Sub
 
     Private Sub Websocket_Closed(sender As Object, e As EventArgs)
@@ -196,6 +196,7 @@ Partial Public Class TallalioSignal
             Dim qty As Short = 0
             Dim maxQty As Short = 0
             Dim avgPrice As Double = 0
+            Dim priceCount As Short = 0
 
             ' With DelArray False, known file names are kept and only new files are appended.
             If DelArray Then ConnectArray.Clear()
@@ -214,7 +215,10 @@ Partial Public Class TallalioSignal
                     maxQty = maxQty + MaxQtySig
 
                     '均價計算 = (引進均價 + 成交回報均價)平均
-                    If AvgPriceSig <> 0 Then avgPrice = (avgPrice + AvgPriceSig) * If(avgPrice = 0, 1, 0.5)
+                    If AvgPriceSig <> 0 Then
+                        priceCount += 1
+                        avgPrice += (AvgPriceSig - avgPrice) / priceCount
+                    End If
 
                     ' Rows are matched by the file name up to its first dot.
                     Dim cRow As Short = GetSignalRow(File.Name.Split(".")(0))
@@ -265,7 +269,7 @@ Partial Public Class TallalioSignal
                     ' A row survives only if a file named after column 3 plus ".txt" still exists
                     ' in the folder.
                     If Not My.Computer.FileSystem.FileExists(ReadTxtPath & getName & ".txt") Then
-                        RemoveConnectArray(getName) '文字檔
+                        RemoveConnectArray(getName & ".txt") '文字檔
                         .Rows.RemoveAt(i)
                     End If
                 Next
@@ -383,6 +387,7 @@ Partial Public Class TallalioSignal
 
     '訊號監控迴圈
     Public Sub RunSignal()
+        Static LastError As String = ""
         Try
             Dim ReadTxtPath As String = Setup.UserControlSetupConnect1.TB_SignalPath.Text
             If ReadTxtPath = "" Then Exit Sub                             '資料夾位置為空
@@ -390,6 +395,7 @@ Partial Public Class TallalioSignal
             Dim qty As Short = 0
             Dim maxQty As Short = 0
             Dim avgPrice As Double = 0
+            Dim priceCount As Short = 0
 
             With DataGridView_Signal
                 Dim txtfileString As String
@@ -413,7 +419,10 @@ Partial Public Class TallalioSignal
                             qty = qty + QtySig
                             maxQty = maxQty + MaxQtySig
                             '均價計算 = (引進均價 + 成交回報均價)平均
-                            If AvgPriceSig <> 0 Then avgPrice = (avgPrice + AvgPriceSig) * If(avgPrice = 0, 1, 0.5)
+                            If AvgPriceSig <> 0 Then
+                                priceCount += 1
+                                avgPrice += (AvgPriceSig - avgPrice) / priceCount
+                            End If
 
                             '依據資訊更新清單
                             If .Rows(i).Cells(4).Value <> QtySig Then
@@ -442,7 +451,11 @@ Partial Public Class TallalioSignal
 
             '檢查進場總量與策略總量
             DoubleCheckQty()
+            LastError = ""
         Catch ex As Exception
+            ' A failure that repeats on every tick is logged once, until a tick succeeds again.
+            If ex.Message <> LastError Then SaveLogs("訊號監控程序，" & ex.Message)
+            LastError = ex.Message
         End Try
     End Sub
 
@@ -470,7 +483,7 @@ Partial Public Class TallalioSignal
             Label_AccountRation.Text = Label_StrategyRation.Text
             ' The account quantity is the ratio applied to the account max, rounded away from
             ' zero. For example, 75% of 10 gives 7.5, which becomes 8.
-            Label_AccountQty.Text = Math.Round(StrategyRation * CDbl(UpDown_AccountMaxQty.Text) * 0.01, 0, MidpointRounding.AwayFromZero)
+            Label_AccountQty.Text = Math.Round(StrategyRation * CDbl(UpDown_AccountMaxQty.Value) * 0.01, 0, MidpointRounding.AwayFromZero)
 
             LogAvgPrice = Math.Round(sAvgPrice, 0)
 
@@ -488,10 +501,10 @@ Partial Public Class TallalioSignal
     End Sub
 
     '確認策略最大值
-    Public Function CheckMaxQty(ByVal value As Short) As Short
-        ' Values above 100 and values below -100 are both replaced with 100.
+    Public Function CheckMaxQty(ByVal value As Double) As Double
+        ' Values above 100 become 100, and values below -100 become -100.
         If value > 100 Or value < -100 Then 'error
-            value = 100 '最大口數滿
+            value = 100 * Math.Sign(value) '最大口數滿
             SaveLogs("進場總口數 > 策略總口數(輸出指標設定有誤)")
         End If
         Return value

@@ -33,7 +33,7 @@ Partial Public Class TallalioSignal
             Case "ImgBtn_Setup"
                 With Setup
                     .Left = Me.Left + (Me.Width - .Width) / 2
-                    .Top = Me.Top + (.Height - Me.Top) / 2
+                    .Top = Me.Top + (Me.Height - .Height) / 2
                     .Opacity = 0.96
                     .TopMost = True
                     .Show()
@@ -41,7 +41,7 @@ Partial Public Class TallalioSignal
             Case "ImgBtn_LoginID"
                 With Login
                     .Left = Me.Left + (Me.Width - .Width) / 2
-                    .Top = Me.Top + (.Height - Me.Top) / 2
+                    .Top = Me.Top + (Me.Height - .Height) / 2
                     .Opacity = 0.96
                     .TopMost = True
                     ' Switching TopMost on and then off raises Login above other windows without
@@ -68,6 +68,7 @@ Partial Public Class TallalioSignal
             Dim t_StrategyQty As Int16 = 0
             Dim t_RationQty As Int16 = 0 '最後出來的倍數
             Dim t_ArgPrice As Double = 0
+            Dim t_PriceCount As Int16 = 0
 
             With DataGridView_Signal
                 For x = 0 To .Rows.Count - 1
@@ -88,10 +89,10 @@ Partial Public Class TallalioSignal
                             t_StrategyQty += t1
                             t_RationQty += t3
                             If t2 <> 0 Then
-                                ' Zero prices are skipped. Each nonzero price is halved together
-                                ' with the running value, so later files weigh more: 100, 200, 300
-                                ' gives 100, then 150, then 225.
-                                t_ArgPrice = (t_ArgPrice + t2) * If(t_ArgPrice = 0, 1, 0.5)
+                                ' Zero prices are skipped. The running value is the mean of the
+                                ' nonzero prices so far: 100, 200, 300 gives 100, then 150, then 200.
+                                t_PriceCount += 1
+                                t_ArgPrice += (t2 - t_ArgPrice) / t_PriceCount
                             End If
 
                             ' 系統庫存 =======================================================================
@@ -176,11 +177,11 @@ Partial Public Class TallalioSignal
         ' TodayDate starts at Date.MinValue, so the first call always enters this branch.
         If TodayDate <> CDate(Now.ToString("yyyy/MM/dd")) Then
             'Save 
-            Dim t1() As DataRow = dt_Log.Select("日期='" & Now.AddDays(-1).ToString("yyyy/MM/dd") & "'")  '當天所有資料
-            ' The whole table is written under yesterday's name, but only if it holds rows dated
-            ' yesterday. Otherwise the table is kept and not cleared.
+            Dim t1() As DataRow = dt_Log.Select("日期<'" & Now.ToString("yyyy/MM/dd") & "'")  '當天所有資料
+            ' The whole table is written under the day of its first row dated before today, but
+            ' only if it holds such rows. Otherwise the table is kept and not cleared.
             If t1.Length > 0 Then
-                dt_Log.WriteXml(Application.StartupPath & "/Log/" & Now.AddDays(-1).ToString("yyyyMMdd"))
+                dt_Log.WriteXml(Application.StartupPath & "/Log/" & Replace(t1(0)("日期"), "/", ""))
                 dt_Log.Clear()
             End If
             DPk_SearchDate.Value = Now

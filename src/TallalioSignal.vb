@@ -147,7 +147,7 @@ Partial Public Class TallalioSignal
             ' The "/" operator gives a Double, which is rounded when assigned. For example, Left
             ' 100, Width 800 and dialog width 400 give 100 + 200 = 300.
             .Left = Me.Left + (Me.Width - .Width) / 2
-            .Top = Me.Top + (.Height - Me.Top) / 2
+            .Top = Me.Top + (Me.Height - .Height) / 2
             .Top += 50
 
             ' Kept just below 1 so the exit dialog stays slightly see-through over the dimmed

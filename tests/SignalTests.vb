@@ -29,7 +29,7 @@ Public Class SignalTests
             Assert.That(.DataGridView_Signal.Rows.Count, [Is].EqualTo(2), "the bad file is skipped")
             Assert.That(.Label_StrategyQty.Text, [Is].EqualTo("3"))
             Assert.That(.TB_StrategyMaxQty.Text, [Is].EqualTo("8"))
-            Assert.That(.Label_StrategyRation.Text, [Is].EqualTo("38%"), "37.5% kept as a whole number by CheckMaxQty")
+            Assert.That(.Label_StrategyRation.Text, [Is].EqualTo("37.5%"))
             Assert.That(App.Forms.Setup.Visible, [Is].False)
             Assert.That(Harness.Logged("訊號串接完畢"))
 
@@ -43,11 +43,11 @@ Public Class SignalTests
 
     <Test>
     Public Sub OnSendsFirstSignalAndOffSendsClose()
-        Harness.HookUp("A,2,100,4", "B,1,200,4")
+        Harness.HookUp("A,2,100,4", "B,1,200,4", "C,1,300,4")
         Dim since As Integer = Harness.ServerCount()
         TurnOn(4, False)
-        ' 38% of 4 lots is 1.52, sent as 2; the average of 100 and 200 is 150.
-        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Any(Function(m) m.StartsWith("New訊號||") And m.EndsWith(",A01,2,150"))))
+        ' 33.3% of 4 lots is 1.33, sent as 1; the average of 100, 200 and 300 is 200.
+        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Any(Function(m) m.StartsWith("New訊號||") And m.EndsWith(",A01,1,200"))))
         Harness.ClickOn(Main.Btn_CloseRun)
         Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Contains("訊號關閉")))
         Assert.That(Main.Timer_Runing.Enabled, [Is].False)
@@ -76,23 +76,25 @@ Public Class SignalTests
 
     <Test>
     Public Sub FileChangeWhileOnIsSentNotedAndResentOnce()
-        Dim folder As String = Harness.HookUp("A,2,100,4", "B,1,200,4")
+        Dim folder As String = Harness.HookUp("A,2,100,4", "B,1,200,4", "C,1,300,4")
         TurnOn(4, False)
         Harness.Pump(500)
         Dim since As Integer = Harness.ServerCount()
-        File.WriteAllText(Path.Combine(folder, "A.txt"), "A,4,120,4")
-        ' 5 of 8 lots: 62.5% is kept as 62, and 62% of 4 is 2.48, sent as 2; the average is 160.
-        Assert.That(Harness.WaitFor(Function() Main.DataGridView_Signal.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(3).Value = "A" And r.Cells(4).Value = 4)))
-        Assert.That(Main.Label_StrategyRation.Text, [Is].EqualTo("62%"))
-        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Where(Function(m) m.EndsWith(",A01,2,160")).Count() = 2, 10000), "sent, then resent once")
+        File.WriteAllText(Path.Combine(folder, "A.txt"), "A,5,120,4")
+        ' 7 of 12 lots: 58.3% of 4 is 2.33, sent as 2; the average of 120, 200 and 300 is 207.
+        Assert.That(Harness.WaitFor(Function() Main.DataGridView_Signal.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(3).Value = "A" And r.Cells(4).Value = 5)))
+        Assert.That(Main.Label_StrategyRation.Text, [Is].EqualTo("58.3%"))
+        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Where(Function(m) m.EndsWith(",A01,2,207")).Count() = 2, 10000), "sent, then resent once")
         Assert.That(Harness.Logged("執行部位確認，再次傳送策略訊號"))
-        Assert.That(App.Forms.Setup.UserControlSetupNotice1.DataGridView_Notice.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(2).Value.ToString().Contains("3 ->5")))
+        Assert.That(App.Forms.Setup.UserControlSetupNotice1.DataGridView_Notice.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(2).Value.ToString().Contains("4 ->7")))
     End Sub
 
     <Test>
-    Public Sub MalformedFileWhileOnGivesErrorNoticeAndTurnsOff()
+    Public Sub MissingOrMalformedFileWhileOn()
         Dim folder As String = Harness.HookUp("A,2,100,4")
         TurnOn(4, False)
+        File.Delete(Path.Combine(folder, "A.txt"))
+        Assert.That(Harness.WaitFor(Function() Harness.Logged("訊號監控程序，")), "a file that cannot be read is logged")
         Dim since As Integer = Harness.ServerCount()
         File.WriteAllText(Path.Combine(folder, "A.txt"), "A,2,100")
         Assert.That(Harness.WaitFor(Function() Not Main.Btn_StartRun.Checked))
@@ -111,7 +113,7 @@ Public Class SignalTests
         Dim since As Integer = Harness.ServerCount()
         File.WriteAllText(Path.Combine(store, "B"), "B,3,300,4")
         Assert.That(Harness.WaitFor(Function() Main.Label_StrategyQty.Text = "5"))
-        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Any(Function(m) m.EndsWith(",A01,2,200"))))
+        Assert.That(Harness.WaitFor(Function() Harness.ServerReceived(since).Any(Function(m) m.EndsWith(",A01,3,200"))), "62.5% of 4 is 2.5, sent as 3")
         File.Delete(Path.Combine(store, "B"))
         Assert.That(Harness.WaitFor(Function() Not Main.Btn_StartRun.Checked), "an empty value turns sending off")
     End Sub
@@ -131,8 +133,10 @@ Public Class SignalTests
         Harness.HookUp("A,2,100,4", "B,1,200,4")
         Main.UpDown_AccountMaxQty.Value = 20
         Assert.That(Main.UpDown_AccountMaxQty.Value, [Is].EqualTo(8))
-        ' 38% of 8 is 3.04.
+        ' 37.5% of 8 is 3.
         Assert.That(Main.Label_AccountQty.Text, [Is].EqualTo("3"))
+        Main.UpDown_AccountMaxQty.Value = 4
+        Assert.That(Main.Label_AccountQty.Text, [Is].EqualTo("2"), "37.5% of the new max 4 is 1.5")
     End Sub
 
     <Test>
@@ -147,7 +151,9 @@ Public Class SignalTests
             .SetRationQty(3, 0, 100, True)
             Assert.That(.Label_StrategyRation.Text, [Is].EqualTo("0%"), "a zero max gives 0%")
             Assert.That(.CheckMaxQty(50), [Is].EqualTo(50))
-            Assert.That(.CheckMaxQty(-150), [Is].EqualTo(100))
+            .SetRationQty(-5, 4, 100, True)
+            Assert.That(.Label_StrategyRation.Text, [Is].EqualTo("-100%"), "a short beyond its max stays short")
+            Assert.That(.Label_AccountQty.Text, [Is].EqualTo("-10"))
             Assert.That(.CheckMaxQty(101), [Is].EqualTo(100))
             Assert.That(Harness.Logged("進場總口數 > 策略總口數(輸出指標設定有誤)"))
         End With
