@@ -1,5 +1,5 @@
 ' Stand-in for the program's signal server, which cannot be had here. Written from the messages
-' the client (src/TallalioSignal.2.vb, TallalioSignal.3.vb) sends and the one reply it handles:
+' the client (src/TallalioSignal.Signal.vb, TallalioSignal.LogAndVersion.vb) sends and the one reply it handles:
 '   訊號連線|<LoginID>|<True/False>|      on open                 -> printed only
 '   New訊號|<LoginID>|date,time,strategy,qty,avg                  -> printed, passed on to the other clients
 '   訊號關閉                                                       -> printed only
