@@ -16,7 +16,7 @@ Partial Public Class TallalioSignal
             Next
         End With
     End Function
-    Public Function GetInttyp(value1 As String, value2 As String, value3 As String) As Boolean
+    Public Function AreIntegers(value1 As String, value2 As String, value3 As String) As Boolean
         Dim x1, x2, x3 As Int16
         ' Uses And rather than AndAlso, so all three values are parsed. Returns True only if every
         ' one parses as Integer.
@@ -53,8 +53,8 @@ Partial Public Class TallalioSignal
     End Sub
     Private Sub Btn_Reset_Click(sender As Object, e As EventArgs) Handles Btn_Reset.Click
         RunSignal_Reset()
-        Dim t1 As String = If(Btn_StartRun.Checked, " 傳送策略 : " & TB_StrategyName.Text & " / 部位 : " & Label_AccountQty.Text & " / 均價 : " & LogAvgPrice, "OFF狀態不傳送訊號")
-        SaveLogs("手動更新完畢，" & t1)
+        Dim SendText As String = If(Btn_StartRun.Checked, " 傳送策略 : " & TB_StrategyName.Text & " / 部位 : " & Label_AccountQty.Text & " / 均價 : " & LogAvgPrice, "OFF狀態不傳送訊號")
+        SaveLogs("手動更新完畢，" & SendText)
     End Sub
     Public Sub RunSignal_Reset() 'On or Off Reset
         Try
@@ -66,8 +66,8 @@ Partial Public Class TallalioSignal
             ' These Int16 totals throw on overflow past 32767, which ends the pass through the
             ' catch below.
             Dim t_StrategyQty As Int16 = 0
-            Dim t_RationQty As Int16 = 0 '最後出來的倍數
-            Dim t_ArgPrice As Double = 0
+            Dim t_StrategyMaxQty As Int16 = 0 '最後出來的倍數
+            Dim t_AvgPrice As Double = 0
             Dim t_PriceCount As Int16 = 0
 
             With DataGridView_Signal
@@ -78,36 +78,36 @@ Partial Public Class TallalioSignal
                     ' A line is used only if it splits into exactly four comma fields, the first
                     ' is not empty, and the last three parse as integers. Any other content leaves
                     ' this row unchanged and reports its 1-based row number.
-                    Select Case myString.Split(",").Count = 4 AndAlso myString.Split(",")(0) <> "" AndAlso GetInttyp(myString.Split(",")(1), myString.Split(",")(2), myString.Split(",")(3))
+                    Select Case myString.Split(",").Count = 4 AndAlso myString.Split(",")(0) <> "" AndAlso AreIntegers(myString.Split(",")(1), myString.Split(",")(2), myString.Split(",")(3))
                         Case True
                             'get Information
-                            Dim t1 As Int16 = myString.Split(",")(1)
-                            Dim t2 As Int16 = myString.Split(",")(2)
-                            Dim t3 As Int16 = myString.Split(",")(3)
+                            Dim t_Qty As Int16 = myString.Split(",")(1)
+                            Dim t_Price As Int16 = myString.Split(",")(2)
+                            Dim t_MaxQty As Int16 = myString.Split(",")(3)
 
                             'Save Information ================================================================
-                            t_StrategyQty += t1
-                            t_RationQty += t3
-                            If t2 <> 0 Then
+                            t_StrategyQty += t_Qty
+                            t_StrategyMaxQty += t_MaxQty
+                            If t_Price <> 0 Then
                                 ' Zero prices are skipped. The running value is the mean of the
                                 ' nonzero prices so far: 100, 200, 300 gives 100, then 150, then 200.
                                 t_PriceCount += 1
-                                t_ArgPrice += (t2 - t_ArgPrice) / t_PriceCount
+                                t_AvgPrice += (t_Price - t_AvgPrice) / t_PriceCount
                             End If
 
                             ' 系統庫存 =======================================================================
-                            If .Rows(x).Cells(4).Value <> t1 Then
-                                SaveLogs("更新訊號-" & .Rows(x).Cells(3).Value & " 部位 : " & .Rows(x).Cells(4).Value & " ->" & t1 & "  價格 : " & .Rows(x).Cells(5).Value & " ->" & t2)
+                            If .Rows(x).Cells(4).Value <> t_Qty Then
+                                SaveLogs("更新訊號-" & .Rows(x).Cells(3).Value & " 部位 : " & .Rows(x).Cells(4).Value & " ->" & t_Qty & "  價格 : " & .Rows(x).Cells(5).Value & " ->" & t_Price)
                                 .Rows(x).Cells(1).Value = Now.ToString("yyyy/MM/dd")
                                 .Rows(x).Cells(2).Value = Now.ToString("HH:mm:ss.fff")
-                                .Rows(x).Cells(4).Value = t1
-                                .Rows(x).Cells(5).Value = t2
+                                .Rows(x).Cells(4).Value = t_Qty
+                                .Rows(x).Cells(5).Value = t_Price
                             End If
 
                             'Max Qty ==========================================================================
-                            If .Rows(x).Cells(6).Value <> t3 Then
-                                SaveLogs("更新訊號-" & .Rows(x).Cells(3).Value & " Max : " & .Rows(x).Cells(6).Value & " --->" & t3)
-                                .Rows(x).Cells(6).Value = t3
+                            If .Rows(x).Cells(6).Value <> t_MaxQty Then
+                                SaveLogs("更新訊號-" & .Rows(x).Cells(3).Value & " Max : " & .Rows(x).Cells(6).Value & " --->" & t_MaxQty)
+                                .Rows(x).Cells(6).Value = t_MaxQty
                             End If
                         Case Else
                             Setup.UserControlSetupNotice1.ReturnErrorMs("更新訊號-第【" & x + 1 & "】筆上傳檔案格式錯誤")
@@ -115,7 +115,7 @@ Partial Public Class TallalioSignal
                 Next
             End With
             ' Runs only after every row was read without an exception.
-            SetRationQty(t_StrategyQty, t_RationQty, t_ArgPrice, False)
+            SetRationQty(t_StrategyQty, t_StrategyMaxQty, t_AvgPrice, False)
         Catch ex As Exception
             SaveLogs("刷新程序，" & ex.Message)
         End Try
@@ -133,7 +133,7 @@ Partial Public Class TallalioSignal
     Private Sub Btn_UpDow2_Click(sender As Object, e As EventArgs) Handles Btn_UpDow2.Click
         Guna2Panel1.Height = If(Btn_UpDow2.Checked, 109, 345)
     End Sub
-    Public Sub SetCreatLogTable()
+    Public Sub SetCreateLogTable()
         Try
             dt_Log = New DataTable("Log")
             dt_Log2 = New DataTable("Log")
@@ -177,11 +177,11 @@ Partial Public Class TallalioSignal
         ' TodayDate starts at Date.MinValue, so the first call always enters this branch.
         If TodayDate <> CDate(Now.ToString("yyyy/MM/dd")) Then
             'Save 
-            Dim t1() As DataRow = dt_Log.Select("日期<'" & Now.ToString("yyyy/MM/dd") & "'")  '當天所有資料
+            Dim OldRows() As DataRow = dt_Log.Select("日期<'" & Now.ToString("yyyy/MM/dd") & "'")  '當天所有資料
             ' The whole table is written under the day of its first row dated before today, but
             ' only if it holds such rows. Otherwise the table is kept and not cleared.
-            If t1.Length > 0 Then
-                dt_Log.WriteXml(Application.StartupPath & "/Log/" & Replace(t1(0)("日期"), "/", ""))
+            If OldRows.Length > 0 Then
+                dt_Log.WriteXml(Application.StartupPath & "/Log/" & Replace(OldRows(0)("日期"), "/", ""))
                 dt_Log.Clear()
             End If
             DPk_SearchDate.Value = Now
@@ -202,10 +202,10 @@ Partial Public Class TallalioSignal
     End Sub
     Public Sub Log_Save()
         Try
-            Dim t1() As DataRow = dt_Log.Select("日期='" & Now.ToString("yyyy/MM/dd") & "'")  '當天所有資料
+            Dim TodayRows() As DataRow = dt_Log.Select("日期='" & Now.ToString("yyyy/MM/dd") & "'")  '當天所有資料
             ' The entire table is written, not only the rows selected here. Nothing is written
             ' when no row is dated today.
-            If t1.Length > 0 Then
+            If TodayRows.Length > 0 Then
                 dt_Log.WriteXml(Application.StartupPath & "/Log/" & Now.ToString("yyyyMMdd"))
             End If
         Catch ex As Exception
@@ -264,7 +264,7 @@ Partial Public Class TallalioSignal
         Setup.UserControlSetupUpdate1.Btn_VersionUpdate.Text = If(sSwitch, "有較新版本", "目前為最新版本")
         SaveLogs(If(sSwitch, "有較新版本", "目前為最新版本"))
     End Sub
-    Public Sub UpdatetOnline()
+    Public Sub UpdateOnline()
         Try
             SaveLogs("執行線上更新......")
             ' The log is saved before the form closes, so today's entries persist.

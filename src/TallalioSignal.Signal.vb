@@ -92,7 +92,7 @@ Partial Public Class TallalioSignal
     Private Sub Websocket_Opened(ByVal sender As Object, ByVal e As EventArgs)
         'start websocket event
         websocket.Send("訊號連線|" & LoginID & "|" & Btn_StartRun.Checked & "|") '建立索引
-        ConectStatus = True
+        ConnectStatus = True
 
         ' WebSocket events arrive off the UI thread, so form work is queued with BeginInvoke.
         Me.BeginInvoke(New Action(Sub() SaveLogs("與Socket伺服器連線成功")))
@@ -103,7 +103,7 @@ Partial Public Class TallalioSignal
 
     Private Sub Websocket_Closed(sender As Object, e As EventArgs)
         'end websocket event
-        ConectStatus = False
+        ConnectStatus = False
         ' The close handler only starts the retry timer. The reconnect itself happens on its tick.
         Me.BeginInvoke(New Action(Sub() SaveLogs("與Socket伺服器失去連線，10秒後執行連線")))
         Me.BeginInvoke(New Action(Sub() Timer_Disconnect.Start()))
@@ -134,9 +134,9 @@ Partial Public Class TallalioSignal
 
     '執行連線
     Public Sub SetConnect()
-        ' Open is skipped while ConectStatus is set, so repeated calls do not reopen a live
+        ' Open is skipped while ConnectStatus is set, so repeated calls do not reopen a live
         ' socket.
-        If Not ConectStatus Then
+        If Not ConnectStatus Then
             SaveLogs("執行連線...")
             websocket.Open()
         End If
@@ -207,7 +207,7 @@ Partial Public Class TallalioSignal
 
                 ' A valid signal file holds four comma fields: name, quantity, average price and
                 ' max quantity.
-                If txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)) Then
+                If txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso AreIntegers(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)) Then
                     Dim QtySig As Short = CShort(txtfileString.Split(",")(1))
                     Dim AvgPriceSig As Short = CShort(txtfileString.Split(",")(2))
                     Dim MaxQtySig As Short = CShort(txtfileString.Split(",")(3))
@@ -290,7 +290,7 @@ Partial Public Class TallalioSignal
         Btn_CloseRun.Enabled = [switch]
     End Sub
 
-    Private Sub Btn_StartRun_Click_1(sender As Object, e As EventArgs) Handles Btn_StartRun.Click, Btn_CloseRun.Click
+    Private Sub Btn_StartRun_Click(sender As Object, e As EventArgs) Handles Btn_StartRun.Click, Btn_CloseRun.Click
         Select Case CType(sender, Guna.UI2.WinForms.Guna2Button).Name
             Case "Btn_StartRun"
                 ' Clicking start leaves the run state off. Only SetOpenRun marks the start button
@@ -335,7 +335,7 @@ Partial Public Class TallalioSignal
                  Label_AccountQty.Text & " / 均價 : " & LogAvgPrice)
 
         '執行起始訊號
-        SendRuestNew()
+        SendRequestNew()
 
         '開啟判斷計時器
         Timer_Runing.Start()
@@ -347,7 +347,7 @@ Partial Public Class TallalioSignal
     Public Sub SetCloseRun()
         Timer_Runing.Stop()
         SaveLogs("關閉傳訊")
-        SendCloseRuest("訊號關閉") '關閉 報單群組
+        SendCloseRequest("訊號關閉") '關閉 報單群組
         StrategyNameBoxStatus(False)
         SetAnimate(False)
     End Sub
@@ -363,11 +363,11 @@ Partial Public Class TallalioSignal
     End Sub
 
     '開關動畫設定
-    Public Sub SetAnimate(ByVal sStauts As Boolean)
+    Public Sub SetAnimate(ByVal sStatus As Boolean)
         Select Case My.Forms.Setup.UserControlSetupSetup1.Switch_Aminated.Checked
             Case True
-                Circle_StrategyRation.Animated = sStauts
-                Circle_AccoutRation.Animated = sStauts
+                Circle_StrategyRation.Animated = sStatus
+                Circle_AccoutRation.Animated = sStatus
             Case False
                 If Circle_StrategyRation.Animated Then Circle_StrategyRation.Animated = False
                 If Circle_AccoutRation.Animated Then Circle_AccoutRation.Animated = False
@@ -405,7 +405,7 @@ Partial Public Class TallalioSignal
                     txtfileString = If(GVswitch,
                                         GV_GetNamedString(.Rows(i).Cells(3).Value, ""),
                                         My.Computer.FileSystem.ReadAllText(ReadTxtPath & .Rows(i).Cells(3).Value & ".txt"))
-                    Select Case If(txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso GetInttyp(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)), 1, 0)
+                    Select Case If(txtfileString.Split(",").Count = 4 AndAlso txtfileString.Split(",")(0) <> "" AndAlso AreIntegers(txtfileString.Split(",")(1), txtfileString.Split(",")(2), txtfileString.Split(",")(3)), 1, 0)
                         Case 0       'line length Error !!!
                             ' A malformed entry stops sending and resets the buttons, but the loop
                             ' still finishes and the totals are still applied.
@@ -489,7 +489,7 @@ Partial Public Class TallalioSignal
 
             If Btn_StartRun.Checked Then
                 '下單訊號
-                SendRuestNew()
+                SendRequestNew()
 
                 '顯示下單數量
                 Setup.UserControlSetupNotice1.EnterName(TB_StrategyName.Text & "|" & StrategyOldQty & " ->" & CInt(sQty))
@@ -532,7 +532,7 @@ Partial Public Class TallalioSignal
             If ValueI.TotalSeconds > CheckOrderSeconds Then
                 Timestamp = CDate("00:00")
                 SaveLogs("執行部位確認，再次傳送策略訊號")
-                SendRuestNew()
+                SendRequestNew()
             End If
         End If
     End Sub
@@ -551,20 +551,20 @@ Partial Public Class TallalioSignal
         GVswitch = value
     End Sub
 
-    Public Sub SendRuest(ByVal sString As String)
+    Public Sub SendRequest(ByVal sString As String)
         If sString <> "" Then
             websocket.Send("New訊號|" & LoginID & "|" & sString)
         End If
     End Sub
 
     '發送訊號
-    Public Sub SendRuestNew()
+    Public Sub SendRequestNew()
         ' The message is "New訊號|login|date,time,strategy,account quantity,average price".
         websocket.Send("New訊號|" & LoginID & "|" & Now.ToString("yyyy/MM/dd") & "," & Now.ToString("HH:mm:ss.fff") & "," & TB_StrategyName.Text & "," & Label_AccountQty.Text & "," & Math.Round(LogAvgPrice, 0))
     End Sub
 
     '要求關閉
-    Public Sub SendCloseRuest(ByVal sString As String)
+    Public Sub SendCloseRequest(ByVal sString As String)
         If sString <> "" Then
             websocket.Send(sString)
         End If

@@ -13,7 +13,7 @@ Partial Public Class TallalioSignal
 
     Dim websocket As WebSocket = Nothing
     Dim strSendText As String = String.Empty
-    Dim ConectStatus As Boolean = False
+    Dim ConnectStatus As Boolean = False
     Dim ConnectArray As New ArrayList
     Dim LoginID As String = ""
     Dim DetectionTime As Double = 0
@@ -65,7 +65,7 @@ Partial Public Class TallalioSignal
 
         ' Created before the socket is opened, so the log tables already exist when any socket
         ' event can arrive.
-        SetCreatLogTable()
+        SetCreateLogTable()
 
         '建立伺服器連線
         websocket = New WebSocket(My.Settings.ServerUrl)

@@ -14,7 +14,7 @@ Public Class LogTests
         Assert.That(main.DataGridView_Logs.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(2).Value = "測試紀錄一"))
         main.Log_Save()
         Assert.That(File.ReadAllText(DayFile(Now)), Does.Contain("測試紀錄一"))
-        main.SetCreatLogTable()
+        main.SetCreateLogTable()
         Assert.That(Harness.Logged("測試紀錄一"), "today's file is reloaded at start")
 
         Dim earlier As New DataTable("Log")

@@ -40,7 +40,7 @@ Public Class ServerTests
         Harness.ClickOn(App.Forms.Login.Btn_Confirm)
         Assert.That(App.Forms.Login.Visible Or App.Forms.CTOpacityScreen.Visible, [Is].False)
         Dim since As Integer = Harness.ServerCount()
-        main.SendRuestNew()
+        main.SendRequestNew()
         Assert.That(Harness.WaitFor(Function() Harness.ServerSaw("< New訊號|U77|", since)))
         main.SetLoginID("")
     End Sub

@@ -38,7 +38,7 @@ Module UpdateDriver
         App.Settings("ServerUrl") = "ws://127.0.0.1:9"
         App.Forms.TallalioSignal.Show()
         Application.DoEvents()
-        App.Forms.TallalioSignal.UpdatetOnline()
+        App.Forms.TallalioSignal.UpdateOnline()
     End Sub
 
 End Module
