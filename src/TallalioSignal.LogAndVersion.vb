@@ -185,9 +185,7 @@ Partial Public Class TallalioSignal
                 dt_Log.Clear()
             End If
             DPk_SearchDate.Value = Now
-            With Me
-                .TodayDate = CDate(Now.ToString("yyyy/MM/dd"))
-            End With
+            TodayDate = CDate(Now.ToString("yyyy/MM/dd"))
         End If
     End Sub
     Public Sub SetSelectLast()

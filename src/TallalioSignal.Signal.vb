@@ -3,7 +3,6 @@ Imports SuperSocket.ClientEngine
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Text
 Imports System.Net.Mail
-Imports Telegram.Bot
 
 Partial Public Class TallalioSignal
     Inherits System.Windows.Forms.Form
@@ -300,7 +299,7 @@ Partial Public Class TallalioSignal
                 If CheckRun() Then
                     SetOpacityScreen()
                     With My.Forms.CTWarning
-                        .Left = CInt(Me.Left + (Me.Width - .Width) / 2)
+                        .Left = Me.Left + (Me.Width - .Width) / 2
                         .Top = Me.Top + 170
                         .Show()
                     End With
@@ -355,10 +354,9 @@ Partial Public Class TallalioSignal
 
     '策略組 開關
     Public Sub StrategyNameBoxStatus(ByVal sStatus As Boolean)
-        ' The integers convert to Boolean, so while running the name and max quantity cannot be
-        ' edited.
-        TB_StrategyName.Enabled = If(sStatus, 0, 1)
-        UpDown_AccountMaxQty.Enabled = If(sStatus, 0, 1)
+        ' While running, the name and max quantity cannot be edited.
+        TB_StrategyName.Enabled = Not sStatus
+        UpDown_AccountMaxQty.Enabled = Not sStatus
 
     End Sub
 
@@ -468,8 +466,8 @@ Partial Public Class TallalioSignal
             ' The old quantity is captured before the label is overwritten, for the "old -> new"
             ' notice.
             Dim StrategyOldQty As Short = CShort(Label_StrategyQty.Text)
-            Label_StrategyQty.Text = CInt(sQty)
-            TB_StrategyMaxQty.Text = CInt(sMaxQty)
+            Label_StrategyQty.Text = sQty
+            TB_StrategyMaxQty.Text = sMaxQty
 
             ' A zero max gives 0% instead of dividing by zero. For example, 3 of 4 lots gives
             ' 75.0.
@@ -492,7 +490,7 @@ Partial Public Class TallalioSignal
                 SendRequestNew()
 
                 '顯示下單數量
-                Setup.UserControlSetupNotice1.EnterName(TB_StrategyName.Text & "|" & StrategyOldQty & " ->" & CInt(sQty))
+                Setup.UserControlSetupNotice1.EnterName(TB_StrategyName.Text & "|" & StrategyOldQty & " ->" & sQty)
                 ' The timestamp starts the countdown that DoubleCheckQty uses to resend once.
                 Timestamp = DateTime.Now
 
@@ -513,7 +511,7 @@ Partial Public Class TallalioSignal
     '設定開關狀態
     Public Sub SetBtnStatus(ByVal sSwitch As Boolean)
         Btn_StartRun.Checked = sSwitch
-        Btn_CloseRun.Checked = If(sSwitch, 0, 1)
+        Btn_CloseRun.Checked = Not sSwitch
     End Sub
 
     '修改 訊號輪詢秒數
@@ -528,8 +526,7 @@ Partial Public Class TallalioSignal
         ' CDate("00:00") marks that no resend is pending. It is restored after one resend, so each
         ' send is repeated at most once.
         If Timestamp <> CDate("00:00") Then
-            Dim ValueI = (DateTime.Now - Timestamp)
-            If ValueI.TotalSeconds > CheckOrderSeconds Then
+            If (DateTime.Now - Timestamp).TotalSeconds > CheckOrderSeconds Then
                 Timestamp = CDate("00:00")
                 SaveLogs("執行部位確認，再次傳送策略訊號")
                 SendRequestNew()
@@ -539,11 +536,8 @@ Partial Public Class TallalioSignal
 
     '取得文字檔內容
     Public Shared Function GV_GetNamedString(ByVal sStringVarName As String, ByVal sErrorCode As String) As String
-        Dim Var As IntPtr
-        Var = GetNamedString(sStringVarName, sErrorCode)
         ' The returned pointer is read as an ANSI string.
-        Dim str As String = Marshal.PtrToStringAnsi(Var)
-        Return str
+        Return Marshal.PtrToStringAnsi(GetNamedString(sStringVarName, sErrorCode))
     End Function
 
     '設定開關

@@ -1,8 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports WebSocket4Net
-Imports Telegram
-Imports Telegram.Bot
-Imports Telegram.Bot.Types
 Imports System.ComponentModel
 Imports Microsoft.VisualBasic.FileIO
 

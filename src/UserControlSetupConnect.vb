@@ -3,9 +3,8 @@ Public Class UserControlSetupConnect
     Private Sub TB_SignalPath_IconRightClick(sender As Object, e As EventArgs) Handles TB_SignalPath.IconRightClick
         Try
             Dim AddFolder As New FolderBrowserDialog
-            Dim Result As Short = CShort(AddFolder.ShowDialog())
             ' Cancelling or closing the dialog leaves the previous path untouched.
-            If Result = DialogResult.OK Then
+            If AddFolder.ShowDialog() = DialogResult.OK Then
                 ' Appends a backslash so the saved path always ends with a separator.
                 TB_SignalPath.Text = AddFolder.SelectedPath & "\"
             End If
